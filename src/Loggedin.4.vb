@@ -1,0 +1,406 @@
+Imports System
+Imports System.Net
+Imports System.Net.Mail
+Imports System.Diagnostics
+Imports System.IO
+Imports Microsoft.WindowsAPICodePack.Taskbar
+Imports Microsoft.WindowsAPICodePack.Dialogs
+Imports Microsoft.WindowsAPICodePack.Shell
+Partial Public Class Loggedin
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Me.Text = "Locky (" & My.Settings.username & ")" & " - Saving standard information..."
+        If My.Settings.balloon = True Then
+            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+            NotifyIcon1.BalloonTipTitle = "Saving standard information..."
+            NotifyIcon1.BalloonTipText = "Saving standard username and password."
+            NotifyIcon1.ShowBalloonTip(0)
+        End If
+        My.Settings.stname = TextBox1.Text
+        My.Settings.stpass = TextBox3.Text
+        setInfo.TextBox6.Text = My.Settings.stname
+        setInfo.TextBox5.Text = My.Settings.stpass
+        My.Settings.Save()
+        Dim tbpass As String
+        tbpass = TextBox3.Text
+        If CheckBox2.Checked = True Then
+            tbpass = "ѺѺѺѺѺѺѺ"
+        Else
+            tbpass = TextBox3.Text
+        End If
+        Me.Text = "Locky (" & My.Settings.username & ")"
+        If My.Settings.balloon = True Then
+            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+            NotifyIcon1.BalloonTipTitle = "Saving standard information completed!"
+            NotifyIcon1.BalloonTipText = "Standard information saved successfully" & vbNewLine & "Username: " & TextBox1.Text & vbNewLine & "Password: " & tbpass & vbNewLine
+            NotifyIcon1.ShowBalloonTip(0)
+        Else
+            MsgBox("Standard information saved!" & vbNewLine & vbNewLine & "Username: " & TextBox1.Text & vbNewLine & "Password: " & tbpass, MsgBoxStyle.Information, "Saved!")
+        End If
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
+        CheckForUpdates()
+    End Sub
+    Sub CheckForUpdates()
+        Try
+            Me.Text = "Locky (" & My.Settings.username & ")" & " - Checking for updates..."
+            If My.Settings.balloon Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                NotifyIcon1.BalloonTipTitle = "Checking for updates..."
+                NotifyIcon1.BalloonTipText = "Checking for a new version of Locky."
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
+            End If
+            Dim request As HttpWebRequest = DirectCast(WebRequest.Create("http://downloads.lockyapp.example/Locky-version.txt"), HttpWebRequest)
+            Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+            Dim reader As New StreamReader(response.GetResponseStream())
+            Dim myQuoteOfTheDay As String = reader.ReadToEnd()
+            If myQuoteOfTheDay.Contains(Application.ProductVersion) Then
+                If My.Settings.balloon Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                    NotifyIcon1.BalloonTipTitle = "Check for updates complete!"
+                    NotifyIcon1.BalloonTipText = "No updates available your uptodate."
+                    NotifyIcon1.ShowBalloonTip(0)
+                Else
+                    MsgBox("No updates available your uptodate")
+                End If
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                End If
+            Else
+                If My.Settings.balloon = True Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                    NotifyIcon1.BalloonTipTitle = "Check for updates complete!"
+                    NotifyIcon1.BalloonTipText = "New update available."
+                    NotifyIcon1.ShowBalloonTip(0)
+                    Process.Start("http://www.lockyapp.example/")
+                Else
+                    MsgBox("New update available")
+                    Process.Start("http://www.lockyapp.example/")
+                End If
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                End If
+            End If
+            Me.Text = "Locky (" & My.Settings.username & ")"
+        Catch ex As Exception
+            Me.Text = "Locky (" & My.Settings.username & ")"
+            If My.Settings.balloon Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                NotifyIcon1.BalloonTipTitle = "Eror checking for updates try again!"
+                NotifyIcon1.BalloonTipText = "Try again or check http://www.lockyapp.example"
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+        End Try
+    End Sub
+    Private Sub OpenInTextFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInTextFileToolStripMenuItem.Click
+        If My.Settings.show = True Then
+            If CheckBox2.Checked = True Then
+                Me.Text = "Locky (" & My.Settings.username & ")" & " - Exporting..."
+                If My.Settings.balloon = True Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                    NotifyIcon1.BalloonTipTitle = "Exporting..."
+                    NotifyIcon1.BalloonTipText = "Exporting all your passwords."
+                    NotifyIcon1.ShowBalloonTip(0)
+                End If
+                CheckBox4.Checked = True
+                showe.Show()
+                HelpToolStripMenuItem.Enabled = False
+                setInfo.Close()
+            Else
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
+                End If
+                Try
+                    If My.Settings.balloon = True Then
+                        NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                        NotifyIcon1.BalloonTipTitle = "Exporting..."
+                        NotifyIcon1.BalloonTipText = "Exporting all your passwords."
+                        NotifyIcon1.ShowBalloonTip(0)
+                    End If
+                    Dim datetoday As Date = DateValue(Now)
+                    Label7.Text = datetoday
+                    Label7.Text = Label7.Text.Replace("/", "-")
+                    Me.Text = "Locky (" & My.Settings.username & ")" & " - Exporting..."
+                    sFile.FileName = "Locky BackUp " & Label7.Text
+                    sFile.Filter = "Locky File (*.Locky) | *.Locky"
+                    If (sFile.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+                        If My.Settings.balloon = True Then
+                            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                            NotifyIcon1.BalloonTipTitle = "Canceled exporting!"
+                            NotifyIcon1.BalloonTipText = "All your passwords not been exported!"
+                            NotifyIcon1.ShowBalloonTip(0)
+                        End If
+                        If My.Settings.win7 = True Then
+                            TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                        End If
+                        Exit Sub
+                    Else
+                    End If
+                    w = New StreamWriter(sFile.FileName)
+                    For i As Integer = 0 To ListBox2.Items.Count - 1
+                        w.WriteLine(ListBox2.Items.Item(i))
+                        w.WriteLine(ListBox1.Items.Item(i))
+                        w.WriteLine(ListBox3.Items.Item(i))
+                        w.WriteLine(My.Settings.Regel)
+                    Next i
+                    w.Close()
+                    My.Settings.backup = Label7.Text
+                    My.Settings.Save()
+                    Me.Text = "Locky (" & My.Settings.username & ")"
+                    If My.Settings.balloon = True Then
+                        NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                        NotifyIcon1.BalloonTipTitle = "Exporting completed!"
+                        NotifyIcon1.BalloonTipText = "All your passwords have been exported successfully."
+                        NotifyIcon1.ShowBalloonTip(0)
+                    End If
+                    If My.Settings.win7 = True Then
+                        TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                    End If
+                Catch ex As Exception
+
+                    If My.Settings.balloon = True Then
+                        NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                        NotifyIcon1.BalloonTipTitle = "Error exporting!"
+                        NotifyIcon1.BalloonTipText = "All your passwords have failed to export."
+                        NotifyIcon1.ShowBalloonTip(0)
+                    End If
+                    If My.Settings.win7 = True Then
+                        TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                    End If
+                End Try
+            End If
+        Else
+            Try
+                If My.Settings.balloon = True Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                    NotifyIcon1.BalloonTipTitle = "Exporting..."
+                    NotifyIcon1.BalloonTipText = "Exporting all your passwords."
+                    NotifyIcon1.ShowBalloonTip(0)
+                End If
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
+                End If
+                Dim datetoday As Date = DateValue(Now)
+                Label7.Text = datetoday
+                Label7.Text = Label7.Text.Replace("/", "-")
+                Me.Text = "Locky (" & My.Settings.username & ")" & " - Exporting..."
+                sFile.FileName = "Locky BackUp " & Label7.Text
+                sFile.Filter = "Locky File (*.Locky) | *.Locky"
+                If (sFile.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+                    If My.Settings.balloon = True Then
+                        NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                        NotifyIcon1.BalloonTipTitle = "Canceled exporting!"
+                        NotifyIcon1.BalloonTipText = "All your passwords not been exported!"
+                        NotifyIcon1.ShowBalloonTip(0)
+                    End If
+                    If My.Settings.win7 = True Then
+                        TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                    End If
+                    Exit Sub
+                Else
+                End If
+                w = New StreamWriter(sFile.FileName)
+                For i As Integer = 0 To ListBox2.Items.Count - 1
+                    w.WriteLine(ListBox2.Items.Item(i))
+                    w.WriteLine(ListBox1.Items.Item(i))
+                    w.WriteLine(ListBox3.Items.Item(i))
+                    w.WriteLine(My.Settings.Regel)
+                Next i
+                w.Close()
+                My.Settings.backup = Label7.Text
+                My.Settings.Save()
+                Me.Text = "Locky (" & My.Settings.username & ")"
+                If My.Settings.balloon = True Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                    NotifyIcon1.BalloonTipTitle = "Exporting completed!"
+                    NotifyIcon1.BalloonTipText = "All your passwords have been exported successfully."
+                    NotifyIcon1.ShowBalloonTip(0)
+                End If
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                End If
+            Catch ex As Exception
+
+                If My.Settings.balloon = True Then
+                    NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                    NotifyIcon1.BalloonTipTitle = "Error exporting!"
+                    NotifyIcon1.BalloonTipText = "All your passwords have failed to export."
+                    NotifyIcon1.ShowBalloonTip(0)
+                Else
+                    MsgBox("All your passwords have failed to export.", MsgBoxStyle.Exclamation, "Error exporting!")
+                End If
+                If My.Settings.win7 = True Then
+                    TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+                End If
+            End Try
+        End If
+    End Sub
+    Private Sub LoadTextFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadTextFileToolStripMenuItem.Click
+        Me.Text = "Locky (" & My.Settings.username & ")" & " - Importing..."
+        If My.Settings.balloon = True Then
+            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+            NotifyIcon1.BalloonTipTitle = "Importing..."
+            NotifyIcon1.BalloonTipText = "Importing new passwords."
+            NotifyIcon1.ShowBalloonTip(0)
+        End If
+        If My.Settings.win7 = True Then
+            TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
+        End If
+        oFile.FileName = "Locky File Name"
+        oFile.Filter = "Locky File (*.Locky) | *.Locky|Text File (*.txt) | *.txt"
+        If (oFile.ShowDialog() = Windows.Forms.DialogResult.Cancel) Then
+            If My.Settings.balloon = True Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                NotifyIcon1.BalloonTipTitle = "Canceled importing!"
+                NotifyIcon1.BalloonTipText = "All your new passwords have not been imported!"
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+            Me.Text = "Locky (" & My.Settings.username & ")"
+            Exit Sub
+        Else
+        End If
+        Try
+            Dim r As New StreamReader(oFile.FileName)
+            Dim str As String
+            str = r.ReadToEnd
+            Dim lns() As String
+            lns = str.Split(Chr(13))
+            ListBox5.Items.AddRange(lns)
+            Do
+                ListBox5.SelectedIndex = 0
+                ListBox2.Items.Add(ListBox5.SelectedItem)
+                ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
+                ListBox5.SelectedIndex = 0
+                ListBox1.Items.Add(ListBox5.SelectedItem)
+                ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
+                ListBox5.SelectedIndex = 0
+                ListBox3.Items.Add(ListBox5.SelectedItem)
+                ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
+                ListBox5.SelectedIndex = 0
+                ListBox4.Items.Add(ListBox5.SelectedItem)
+                ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
+            Loop Until ListBox5.Items.Count = 1
+            r.Close()
+            ListBox5.Items.Clear()
+            If My.Settings.balloon = True Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                NotifyIcon1.BalloonTipTitle = "Importing completed!"
+                NotifyIcon1.BalloonTipText = "All your new passwords have been imported successfully."
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+        Catch ex As Exception
+            If My.Settings.balloon = True Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+                NotifyIcon1.BalloonTipTitle = "Error importing!"
+                NotifyIcon1.BalloonTipText = "All your new passwords have failed to import."
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+        End Try
+        Me.Text = "Locky (" & My.Settings.username & ")"
+    End Sub
+    Private Sub ReloadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
+        Me.Text = "Locky (" & My.Settings.username & ")" & " - Reloading..."
+        If My.Settings.balloon = True Then
+            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+            NotifyIcon1.BalloonTipTitle = "Reloading..."
+            NotifyIcon1.BalloonTipText = "Reloading all your passwords."
+            NotifyIcon1.ShowBalloonTip(0)
+        End If
+        If My.Settings.win7 = True Then
+            TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
+        End If
+        Try
+            ListBox1.Items.Clear()
+            ListBox2.Items.Clear()
+            ListBox3.Items.Clear()
+            ListBox4.Items.Clear()
+
+            Dim strSomething As String
+            For Each strSomething In My.Settings.strings
+                ListBox1.Items.Add(strSomething)
+                count += 1
+            Next
+
+            Dim strSomething2 As String
+            For Each strSomething2 In My.Settings.strings2
+                ListBox2.Items.Add(strSomething2)
+                count += 1
+            Next
+
+            Dim strSomething3 As String
+            For Each strSomething3 In My.Settings.strings3
+                ListBox3.Items.Add(strSomething3)
+                count += 1
+            Next
+
+            Dim strSomething4 As String
+            For Each strSomething4 In My.Settings.bar
+                ListBox4.Items.Add(strSomething4)
+                count += 1
+            Next
+            Me.Text = "Locky (" & My.Settings.username & ")"
+            If My.Settings.balloon = True Then
+                NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+                NotifyIcon1.BalloonTipTitle = "Reloading complete!"
+                NotifyIcon1.BalloonTipText = "Reloaded all your passwords successfully."
+                NotifyIcon1.ShowBalloonTip(0)
+            End If
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+        Catch ex As Exception
+            If My.Settings.win7 = True Then
+                TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
+            End If
+        End Try
+    End Sub
+    Private Sub ToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
+        If CheckBox7.Checked = True Then
+            Dim vSearch2 As Integer = ListBox2.Items.Count - 1
+            For vCount2 As Integer = 0 To vSearch2
+                Dim word2 As String = CType(ListBox2.Items(vCount2), String)
+                If InStr(word2.ToLower, ToolStripTextBox1.Text.ToLower) Then
+                    ListBox2.SelectedItem = word2
+                End If
+            Next vCount2
+        End If
+        If CheckBox9.Checked = True Then
+            Dim vSearch1 As Integer = ListBox1.Items.Count - 1
+            For vCount1 As Integer = 0 To vSearch1
+                Dim word As String = CType(ListBox1.Items(vCount1), String)
+                If InStr(word.ToLower, ToolStripTextBox1.Text.ToLower) Then
+                    ListBox1.SelectedItem = word
+                End If
+            Next vCount1
+        End If
+        If CheckBox10.Checked = True Then
+            Dim vSearch3 As Integer = ListBox3.Items.Count - 1
+            For vCount3 As Integer = 0 To vSearch3
+                Dim word3 As String = CType(ListBox3.Items(vCount3), String)
+                If InStr(word3.ToLower, ToolStripTextBox1.Text.ToLower) Then
+                    ListBox3.SelectedItem = word3
+                End If
+            Next vCount3
+        End If
+    End Sub
+    Private Sub SearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class
