@@ -10,12 +10,6 @@ Partial Public Class Loggedin
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' FlashWindow from user32. Each call with a nonzero binvert flips the window's flash state, so
-    ''' calling it on every Timer5 tick keeps the taskbar button blinking.
-    ''' </summary>
-    Declare Function blinken Lib "user32.dll" Alias "FlashWindow" (ByVal hwnd As Integer, ByVal binvert As Integer) As Integer
-
-    ''' <summary>
     ''' Moves the selected entry one row up in all five lists. The six nested checks only require
     ''' that ListBox1, ListBox2 and ListBox3 share one selected index; ListBox4 and ListBox5 are not
     ''' compared. If they differ, both move buttons are disabled and nothing moves.

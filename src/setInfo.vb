@@ -52,7 +52,7 @@ Partial Public Class setInfo
     ''' This undoes the locks set in Load. It must re-enable everything Load disabled, or those
     ''' windows stay unusable after this one closes.
     ''' </summary>
-    Private Sub setInfo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub setInfo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         CheckBox17.Checked = False
         Loggedin.CheckBox2.Enabled = True
         Loggedin.Enabled = True
@@ -64,7 +64,7 @@ Partial Public Class setInfo
     ''' CheckBox16 is checked here and cleared as the last step, so it is checked only while this
     ''' method fills the controls. Keep that final line last.
     ''' </summary>
-    Private Sub setInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub setInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CheckBox16.Checked = True
         ' CheckBox17 stays checked while this window is open. FormClosing clears it again.
         CheckBox17.Checked = True

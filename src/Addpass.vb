@@ -1,0 +1,3 @@
+Public Class Addpass
+
+End Class

@@ -1,0 +1,3 @@
+Public Class chance
+
+End Class

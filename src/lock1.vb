@@ -1,0 +1,3 @@
+Public Class lock1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class showe
+
+End Class
