@@ -1,0 +1,31 @@
+Public Class LoginTests
+
+    <Fact>
+    Public Sub OnlyTheTextPasswordOpensLoggedinWithTheSavedEntriesInStep()
+        Ui.Run(Sub()
+                   Settings.nopass = False
+                   Settings.pwd = "secret"
+                   Settings.strings = List("ann", "bob")
+                   Settings.strings2 = List("a.example", "b.example")
+                   Settings.strings3 = List("pa", "pb")
+                   Settings.bar = List("--", "--")
+                   Dim login As Evdelor.textpassword = Forms.textpassword
+                   login.Show()
+                   login.TextBox1.Text = "wrong"
+                   login.Button1.PerformClick()
+                   Dim main As Evdelor.Loggedin = Forms.Loggedin
+                   Assert.False(main.Visible)
+                   Assert.True(login.Label2.Visible)
+
+                   login.TextBox1.Text = "secret"
+                   login.Button1.PerformClick()
+                   Assert.True(main.Visible)
+                   Assert.False(login.Visible)
+                   Assert.Equal({"a.example", "b.example"}, Items(main.ListBox2))
+                   Assert.Equal({"ann", "bob"}, Items(main.ListBox1))
+                   Assert.Equal({"pa", "pb"}, Items(main.ListBox3))
+                   main.ListBox2.SelectedIndex = 1
+                   Assert.Equal({"b.example", "bob", "pb"}, {main.TextBox2.Text, main.TextBox1.Text, main.TextBox3.Text})
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,48 @@
+''' <summary>
+''' Runs a test's steps on a thread of its own, as Locky's UI thread. The program's default form
+''' instances (My.Forms) belong to the thread that made them, so every test starts with new forms,
+''' and with the settings at their first-start defaults.
+''' </summary>
+Friend Module Ui
+    Friend ReadOnly Property Settings As Evdelor.My.MySettings
+        Get
+            Return Evdelor.My.MySettings.Default
+        End Get
+    End Property
+
+    Friend ReadOnly Property Forms As Object
+        Get
+            Return Evdelor.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend Function List(ParamArray items As String()) As StringCollection
+        Dim result As New StringCollection()
+        result.AddRange(items)
+        Return result
+    End Function
+
+    Friend Function Items(list As ListBox) As String()
+        Return list.Items.Cast(Of String)().ToArray()
+    End Function
+
+    Friend Sub Run(steps As Action)
+        Dim failure As Exception = Nothing
+        Dim worker As New Thread(Sub()
+                                     Try
+                                         Settings.Reset()
+                                         steps()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                             form.Dispose()
+                                         Next
+                                     End Try
+                                 End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+End Module
