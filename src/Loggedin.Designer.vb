@@ -209,6 +209,7 @@ Partial Class Loggedin
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(150, 20)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(150, 20)
         '
         'ToolStripMenuItem2
         '

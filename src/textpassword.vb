@@ -1,7 +1,7 @@
 Public Class textpassword
 
     Private Sub textpassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = My.Settings.username
+        Label1.Text = "Locky (" & My.Settings.username & ")"
         Me.BackColor = My.Settings.bgcolor
         TextBox1.BackColor = My.Settings.txtcolor
         Button1.BackColor = My.Settings.btncolor

@@ -1,3 +1,6 @@
+' The forms and the settings are the program's own single instances: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's steps on a thread of its own, as Locky's UI thread. The program's default form
 ''' instances (My.Forms) belong to the thread that made them, so every test starts with new forms,
