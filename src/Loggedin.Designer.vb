@@ -63,15 +63,15 @@ Partial Class Loggedin
         Me.Label3 = New System.Windows.Forms.Label()
         Me.ListBox2 = New System.Windows.Forms.ListBox()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.ListBox6 = New System.Windows.Forms.ListBox()
         Me.ListBox3 = New System.Windows.Forms.ListBox()
+        Me.ListBox6 = New System.Windows.Forms.ListBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.add = New System.Windows.Forms.Button()
@@ -457,6 +457,15 @@ Partial Class Loggedin
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(190, 199)
         '
+        'ListBox3
+        '
+        Me.ListBox3.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.ListBox3.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.ListBox3.FormattingEnabled = True
+        Me.ListBox3.Location = New System.Drawing.Point(404, 50)
+        Me.ListBox3.Name = "ListBox3"
+        Me.ListBox3.Size = New System.Drawing.Size(190, 199)
+        '
         'ListBox6
         '
         Me.ListBox6.BackColor = System.Drawing.SystemColors.ScrollBar
@@ -466,15 +475,6 @@ Partial Class Loggedin
         Me.ListBox6.Name = "ListBox6"
         Me.ListBox6.Size = New System.Drawing.Size(190, 199)
         Me.ListBox6.Visible = False
-        '
-        'ListBox3
-        '
-        Me.ListBox3.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.ListBox3.ContextMenuStrip = Me.ContextMenuStrip1
-        Me.ListBox3.FormattingEnabled = True
-        Me.ListBox3.Location = New System.Drawing.Point(404, 50)
-        Me.ListBox3.Name = "ListBox3"
-        Me.ListBox3.Size = New System.Drawing.Size(190, 199)
         '
         'Label4
         '
@@ -522,6 +522,14 @@ Partial Class Loggedin
         Me.TextBox1.ReadOnly = True
         Me.TextBox1.Size = New System.Drawing.Size(190, 20)
         '
+        'TextBox3
+        '
+        Me.TextBox3.BackColor = System.Drawing.SystemColors.ScrollBar
+        Me.TextBox3.Location = New System.Drawing.Point(404, 275)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.ReadOnly = True
+        Me.TextBox3.Size = New System.Drawing.Size(190, 20)
+        '
         'TextBox4
         '
         Me.TextBox4.BackColor = System.Drawing.SystemColors.ScrollBar
@@ -532,14 +540,6 @@ Partial Class Loggedin
         Me.TextBox4.Size = New System.Drawing.Size(190, 20)
         Me.TextBox4.Text = "ѺѺѺѺѺѺѺ"
         Me.TextBox4.Visible = False
-        '
-        'TextBox3
-        '
-        Me.TextBox3.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.TextBox3.Location = New System.Drawing.Point(404, 275)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.ReadOnly = True
-        Me.TextBox3.Size = New System.Drawing.Size(190, 20)
         '
         'Button5
         '
@@ -862,15 +862,15 @@ Partial Class Loggedin
         Me.Controls.Add(Me.add)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.TextBox3)
         Me.Controls.Add(Me.TextBox4)
+        Me.Controls.Add(Me.TextBox3)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.ListBox3)
         Me.Controls.Add(Me.ListBox6)
+        Me.Controls.Add(Me.ListBox3)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.ListBox2)
         Me.Controls.Add(Me.Label3)
