@@ -9,11 +9,11 @@ Public Class LoginTests
                    Settings.strings2 = List("a.example", "b.example")
                    Settings.strings3 = List("pa", "pb")
                    Settings.bar = List("--", "--")
-                   Dim login As Evdelor.textpassword = Forms.textpassword
+                   Dim login = Forms.textpassword
                    login.Show()
                    login.TextBox1.Text = "wrong"
                    login.Button1.PerformClick()
-                   Dim main As Evdelor.Loggedin = Forms.Loggedin
+                   Dim main = Forms.Loggedin
                    Assert.False(main.Visible)
                    Assert.True(login.Label2.Visible)
 

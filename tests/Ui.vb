@@ -13,7 +13,7 @@ Friend Module Ui
         End Get
     End Property
 
-    Friend ReadOnly Property Forms As Object
+    Friend ReadOnly Property Forms As Evdelor.My.MyProject.MyForms
         Get
             Return Evdelor.My.MyProject.Forms
         End Get
