@@ -4,7 +4,7 @@
 ''' <summary>
 ''' Runs a test's steps on a thread of its own, as Locky's UI thread. The program's default form
 ''' instances (My.Forms) belong to the thread that made them, so every test starts with new forms,
-''' and with the settings at their first-start defaults.
+''' and with the settings at their first-start defaults (Mono's Settings.Reset keeps unsaved values).
 ''' </summary>
 Friend Module Ui
     Friend ReadOnly Property Settings As Evdelor.My.MySettings
@@ -33,7 +33,9 @@ Friend Module Ui
         Dim failure As Exception = Nothing
         Dim worker As New Thread(Sub()
                                      Try
-                                         Settings.Reset()
+                                         For Each setting As Configuration.SettingsProperty In Settings.Properties
+                                             Settings(setting.Name) = New Configuration.SettingsPropertyValue(setting).PropertyValue
+                                         Next
                                          steps()
                                      Catch ex As Exception
                                          failure = ex
