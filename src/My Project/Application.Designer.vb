@@ -13,7 +13,11 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Evdelor.textpassword
+            If My.Settings.one = True Then
+                Me.MainForm = Global.Evdelor.lock1
+            Else
+                Me.MainForm = Global.Evdelor.textpassword
+            End If
         End Sub
     End Class
 End Namespace

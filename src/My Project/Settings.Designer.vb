@@ -66,6 +66,16 @@ Namespace My
         End Property
 
         <UserScopedSetting(), DefaultSettingValue("")> _
+        Public Property advpwd() As String
+            Get
+                Return CType(Me("advpwd"), String)
+            End Get
+            Set(value As String)
+                Me("advpwd") = value
+            End Set
+        End Property
+
+        <UserScopedSetting(), DefaultSettingValue("")> _
         Public Property passhint() As String
             Get
                 Return CType(Me("passhint"), String)
