@@ -424,6 +424,21 @@ Partial Public Class setInfo
         End If
     End Sub
 
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        My.Settings.resave = CheckBox3.Checked
+        My.Settings.Save()
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        My.Settings.question = CheckBox2.Checked
+        My.Settings.Save()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        My.Settings.Regel = Regeltxt.Text
+        My.Settings.Save()
+    End Sub
+
     Private Sub CheckBox20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox20.CheckedChanged
         If CheckBox20.Checked = True Then
             My.Settings.balloon = True

@@ -29,6 +29,30 @@ Friend Module Ui
         Return list.Items.Cast(Of String)().ToArray()
     End Function
 
+    ''' <summary>
+    ''' Answers the modal boxes (message boxes, file dialogs) that open from now on, from a timer on
+    ''' this thread: types fileName into a file dialog, then presses the button named answer. The
+    ''' returned list gets the title of each box answered.
+    ''' </summary>
+    Friend Function AnswerDialogs(answer As String, Optional fileName As String = Nothing) As List(Of String)
+        Dim answered As New List(Of String)
+        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                                       Dim controls = AllControls(box)
+                                       If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                                       answered.Add(box.Text)
+                                       controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+                                   Next
+                               End Sub
+        timer.Start()
+        Return answered
+    End Function
+
+    Private Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c))).ToArray()
+    End Function
+
     Friend Sub Run(steps As Action)
         Dim failure As Exception = Nothing
         Dim worker As New Thread(Sub()
