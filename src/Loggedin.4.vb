@@ -275,7 +275,7 @@ Partial Public Class Loggedin
             Dim str As String
             str = r.ReadToEnd
             Dim lns() As String
-            lns = str.Split(Chr(13))
+            lns = str.Replace(Chr(13), "").Split(Chr(10))
             ListBox5.Items.AddRange(lns)
             Do
                 ListBox5.SelectedIndex = 0

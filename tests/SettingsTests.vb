@@ -41,8 +41,9 @@ Public Class SettingsTests
                    Assert.True(Forms.setInfo.CheckBox3.Checked)
                    Forms.setInfo.CheckBox3.Checked = False
                    Forms.setInfo.Close()
+                   asked = Ui.AnswerDialogs("No")
                    main.Close()
-                   Assert.Equal({"Did you save?"}, asked)
+                   Assert.Empty(asked)
                    Assert.True(main.IsDisposed)
                End Sub)
     End Sub

@@ -30,9 +30,9 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Answers the modal boxes (message boxes, file dialogs) that open from now on, from a timer on
-    ''' this thread: types fileName into a file dialog, then presses the button named answer. The
-    ''' returned list gets the title of each box answered.
+    ''' Answers the next modal box (a message box or a file dialog) from a timer on this thread:
+    ''' types fileName into a file dialog, then presses the button named answer. The returned list
+    ''' gets the title of the box answered.
     ''' </summary>
     Friend Function AnswerDialogs(answer As String, Optional fileName As String = Nothing) As List(Of String)
         Dim answered As New List(Of String)
@@ -42,6 +42,7 @@ Friend Module Ui
                                        Dim controls = AllControls(box)
                                        If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                        answered.Add(box.Text)
+                                       timer.Stop()
                                        controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
                                    Next
                                End Sub
