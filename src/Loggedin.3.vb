@@ -298,6 +298,7 @@ Partial Public Class Loggedin
             On Error Resume Next
             ListBox1.SelectedIndex = ListBox2.SelectedIndex
             On Error Resume Next
+            ListBox4.SelectedIndex = ListBox2.SelectedIndex
             Addpass.Close()
         End If
         If ListBox2.SelectedIndex = ListBox3.SelectedIndex Then

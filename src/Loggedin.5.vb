@@ -33,13 +33,13 @@ Partial Public Class Loggedin
                                     Dim index5 As Integer
                                     If ListBox2.Items.Count >= 0 Then
                                         ' Example: with row 3 selected, index is 2. A copy is
-                                        ' inserted at 2, the old row is removed, and row 2 is
-                                        ' selected. With row 0 or no selection, index is below 0
+                                        ' inserted at 2, the old row (pushed down to 4) is
+                                        ' removed, and row 2 is selected. With row 0 or no selection, index is below 0
                                         ' and this list is left alone.
                                         index = ListBox2.SelectedIndex - 1
                                         If index >= 0 Then
                                             ListBox2.Items.Insert(index, ListBox2.SelectedItem)
-                                            ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
+                                            ListBox2.Items.RemoveAt(index + 2)
                                             ListBox2.SelectedIndex = index
 
                                         End If
@@ -48,7 +48,7 @@ Partial Public Class Loggedin
                                         index2 = ListBox3.SelectedIndex - 1
                                         If index2 >= 0 Then
                                             ListBox3.Items.Insert(index2, ListBox3.SelectedItem)
-                                            ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
+                                            ListBox3.Items.RemoveAt(index2 + 2)
                                             ListBox3.SelectedIndex = index2
 
                                         End If
@@ -58,7 +58,7 @@ Partial Public Class Loggedin
                                         index3 = ListBox1.SelectedIndex - 1
                                         If index3 >= 0 Then
                                             ListBox1.Items.Insert(index3, ListBox1.SelectedItem)
-                                            ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+                                            ListBox1.Items.RemoveAt(index3 + 2)
                                             ListBox1.SelectedIndex = index3
                                         End If
                                     End If
@@ -66,7 +66,7 @@ Partial Public Class Loggedin
                                         index4 = ListBox4.SelectedIndex - 1
                                         If index4 >= 0 Then
                                             ListBox4.Items.Insert(index4, ListBox4.SelectedItem)
-                                            ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
+                                            ListBox4.Items.RemoveAt(index4 + 2)
                                             ListBox4.SelectedIndex = index4
                                         End If
                                     End If
@@ -74,7 +74,7 @@ Partial Public Class Loggedin
                                         index5 = ListBox5.SelectedIndex - 1
                                         If index5 >= 0 Then
                                             ListBox5.Items.Insert(index5, ListBox5.SelectedItem)
-                                            ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
+                                            ListBox5.Items.RemoveAt(index5 + 2)
                                             ListBox5.SelectedIndex = index5
                                         End If
                                     End If

@@ -54,6 +54,16 @@ Friend Module Ui
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c))).ToArray()
     End Function
 
+    ''' <summary>Lets this thread's forms run (timers, closing) until the condition holds, at most 10 s.</summary>
+    Friend Sub WaitUntil(condition As Func(Of Boolean))
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        Do Until condition() OrElse watch.Elapsed.TotalSeconds > 10
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+        Assert.True(condition())
+    End Sub
+
     Friend Sub Run(steps As Action)
         Dim failure As Exception = Nothing
         Dim worker As New Thread(Sub()

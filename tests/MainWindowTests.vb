@@ -1,0 +1,177 @@
+Public Class MainWindowTests
+
+    Private Shared Function ShowThreeEntries() As Evdelor.Loggedin
+        Settings.strings = List("ann", "bob", "cat")
+        Settings.strings2 = List("a.example", "b.example", "c.example")
+        Settings.strings3 = List("pa", "pb", "pc")
+        Settings.bar = List("-a-", "-b-", "-c-")
+        Dim main = Forms.Loggedin
+        main.Show()
+        Return main
+    End Function
+
+    Private Shared Sub AssertRows(main As Evdelor.Loggedin, ParamArray letters As String())
+        Assert.Equal(letters.Select(Function(l) l & ".example"), Items(main.ListBox2))
+        Assert.Equal(letters.Select(Function(l) {"ann", "bob", "cat"}.First(Function(n) n.StartsWith(l))), Items(main.ListBox1))
+        Assert.Equal(letters.Select(Function(l) "p" & l), Items(main.ListBox3))
+        Assert.Equal(letters.Select(Function(l) "-" & l & "-"), Items(main.ListBox4))
+    End Sub
+
+    Private Shared Sub AssertSelected(main As Evdelor.Loggedin, row As Integer, website As String, username As String, password As String)
+        Assert.Equal({row, row, row}, {main.ListBox2.SelectedIndex, main.ListBox1.SelectedIndex, main.ListBox3.SelectedIndex})
+        Assert.Equal({website, username, password}, {main.TextBox2.Text, main.TextBox1.Text, main.TextBox3.Text})
+    End Sub
+
+    <Fact>
+    Public Sub SelectingARowKeepsTheListsInStepAndUpAndDownMoveItInEveryList()
+        Ui.Run(Sub()
+                   Dim main = ShowThreeEntries()
+                   main.ListBox1.SelectedIndex = 2
+                   AssertSelected(main, 2, "c.example", "cat", "pc")
+                   main.ListBox3.SelectedIndex = 0
+                   AssertSelected(main, 0, "a.example", "ann", "pa")
+                   main.ListBox2.SelectedIndex = 1
+                   AssertSelected(main, 1, "b.example", "bob", "pb")
+
+                   main.Button5.PerformClick()
+                   AssertRows(main, "b", "a", "c")
+                   AssertSelected(main, 0, "b.example", "bob", "pb")
+                   main.Button6.PerformClick()
+                   main.Button6.PerformClick()
+                   AssertRows(main, "a", "c", "b")
+                   AssertSelected(main, 2, "b.example", "bob", "pb")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveRemoveAllAndSaveThenReload()
+        Ui.Run(Sub()
+                   Dim main = ShowThreeEntries()
+                   main.ListBox2.SelectedIndex = 1
+                   main.remove.PerformClick()
+                   AssertRows(main, "a", "c")
+                   main.Button1.PerformClick()
+                   Assert.Equal({"ann", "cat"}, Settings.strings.Cast(Of String)())
+                   Assert.Equal({"-a-", "-c-"}, Settings.bar.Cast(Of String)())
+
+                   main.ClearAllToolStripMenuItem1.PerformClick()
+                   AssertRows(main)
+                   main.ReloadToolStripMenuItem.PerformClick()
+                   AssertRows(main, "a", "c")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsARowByWebsiteUsernameOrPassword()
+        Ui.Run(Sub()
+                   Dim main = ShowThreeEntries()
+                   main.ToolStripTextBox1.Text = "B.EX"
+                   AssertSelected(main, 1, "b.example", "bob", "pb")
+                   main.UsernamesToolStripMenuItem.PerformClick()
+                   Assert.Equal("", main.ToolStripTextBox1.Text)
+                   main.ToolStripTextBox1.Text = "ca"
+                   AssertSelected(main, 2, "c.example", "cat", "pc")
+                   main.ToolStripTextBox1.Text = "pa"
+                   AssertSelected(main, 2, "c.example", "cat", "pc")
+                   main.PasswordsToolStripMenuItem.PerformClick()
+                   main.ToolStripTextBox1.Text = "pa"
+                   AssertSelected(main, 0, "a.example", "ann", "pa")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyPutsTheFieldOnTheClipboardAndCoppyShowsItMaskedWhileHiddenAndClosesByItself()
+        Ui.Run(Sub()
+                   Settings.balloon = False
+                   Dim main = ShowThreeEntries()
+                   main.ListBox2.SelectedIndex = 1
+                   main.CopyUsernameToolStripMenuItem.PerformClick()
+                   Dim box = Forms.coppy
+                   Assert.Equal("bob", Clipboard.GetText())
+                   Assert.Equal("bob", box.TextBox1.Text)
+                   Assert.False(box.TextBox2.Visible)
+                   Ui.WaitUntil(Function() box.IsDisposed)
+
+                   main.CopyWebsiteUrlToolStripMenuItem.PerformClick()
+                   box = Forms.coppy
+                   Assert.Equal("b.example", Clipboard.GetText())
+                   Ui.WaitUntil(Function() box.IsDisposed)
+
+                   main.CheckBox2.Checked = True
+                   main.LoadFilesToolStripMenuItem.PerformClick()
+                   Assert.Equal("pb", Clipboard.GetText())
+                   Assert.True(Forms.coppy.TextBox2.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCountdownStartsAtTheSavedCopyValueAndEndsAtZero()
+        Ui.Run(Sub()
+                   Settings.balloon = False
+                   Dim main = ShowThreeEntries()
+                   main.ListBox2.SelectedIndex = 2
+                   main.NumericUpDown1.Value = 2
+                   Assert.Equal(2D, Settings.copy)
+                   main.Button7.PerformClick()
+                   Assert.Equal("2", main.Button7.Text)
+                   Ui.WaitUntil(Function() main.Button7.Text = "1")
+                   Ui.WaitUntil(Function() Not main.Timer4.Enabled)
+                   Assert.StartsWith("Copy", main.Button7.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsStandardInfoAndHideAndShowThePasswords()
+        Ui.Run(Sub()
+                   Dim main = ShowThreeEntries()
+                   main.ListBox2.SelectedIndex = 1
+                   main.Button4.PerformClick()
+                   Assert.Equal({"bob", "pb"}, {Settings.stname, Settings.stpass})
+
+                   main.CheckBox2.Checked = True
+                   Assert.True(main.ListBox6.Visible)
+                   Assert.True(Settings.showpass)
+                   main.CheckBox2.Checked = False
+                   Assert.False(main.ListBox6.Visible)
+                   Assert.False(Settings.showpass)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWithAskToSaveSavesTheListsOnYes()
+        Ui.Run(Sub()
+                   Settings.resave = True
+                   Dim main = ShowThreeEntries()
+                   main.ListBox2.SelectedIndex = 0
+                   main.remove.PerformClick()
+                   Ui.AnswerDialogs("Yes")
+                   main.Close()
+                   Assert.True(main.IsDisposed)
+                   Assert.Equal({"b.example", "c.example"}, Settings.strings2.Cast(Of String)())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheAutomaticBackupIsWrittenOnceAMonthAndFailsWithoutItsFolder()
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Ui.Run(Sub()
+                   Settings.autoback = True
+                   Settings.plek = IO.Path.Combine(folder, "missing")
+                   Dim main = ShowThreeEntries()
+                   Assert.Equal("", Settings.month)
+                   main.Close()
+
+                   Settings.plek = folder
+                   Forms.Loggedin.Show()
+                   Assert.Equal(CStr(Now.Month), Settings.month)
+                   Dim backup = IO.Directory.GetFiles(folder).Single()
+                   Assert.Equal("Locky Automatic BackUp " & Settings.backup & ".Locky", IO.Path.GetFileName(backup))
+                   Forms.Loggedin.Close()
+                   IO.File.Delete(backup)
+
+                   Forms.Loggedin.Show()
+                   Assert.Empty(IO.Directory.GetFiles(folder))
+               End Sub)
+        IO.Directory.Delete(folder, True)
+    End Sub
+End Class
