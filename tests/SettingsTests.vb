@@ -48,3 +48,95 @@ Public Class SettingsTests
                End Sub)
     End Sub
 End Class
+Public Class SettingsWindowTests
+
+    Private Shared Function OpenSettings() As Evdelor.setInfo
+        Forms.Loggedin.Show()
+        Forms.Loggedin.HelpToolStripMenuItem.PerformClick()
+        Return Forms.setInfo
+    End Function
+
+    <Fact>
+    Public Sub UserInfoAndStandardInfoAreSaved()
+        Ui.Run(Sub()
+                   Dim form = OpenSettings()
+                   form.TextBox3.Text = "zoe"
+                   form.TextBox4.Text = "zoe@mail.example"
+                   form.Button16.PerformClick()
+                   Assert.Equal({"zoe", "zoe@mail.example"}, {Settings.username, Settings.Email})
+                   Assert.Equal("Locky (zoe)", Forms.Loggedin.Text)
+                   form.TextBox6.Text = "std"
+                   form.TextBox5.Text = "stdpass"
+                   form.Button17.PerformClick()
+                   Assert.Equal({"std", "stdpass"}, {Settings.stname, Settings.stpass})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachContextMenuBoxShowsOrHidesItsItemAndSavesIt()
+        Ui.Run(Sub()
+                   Settings.m4 = False
+                   Dim form = OpenSettings()
+                   Dim main = Forms.Loggedin
+                   Assert.False(main.RemoveToolStripMenuItem.Available)
+                   Assert.False(form.CheckBox4.Checked)
+                   Dim boxes = {form.CheckBox7, form.CheckBox6, form.CheckBox5, form.CheckBox4, form.CheckBox11, form.CheckBox10,
+                                form.CheckBox8, form.CheckBox9, form.CheckBox14, form.CheckBox12, form.CheckBox13}
+                   Dim items As ToolStripItem() = {main.ChangeSelectedToolStripMenuItem, main.AddNewPasswordToolStripMenuItem, main.SaveToolStripMenuItem,
+                                main.RemoveToolStripMenuItem, main.SaveAsStandardInfoToolStripMenuItem, main.OpenWebsiteToolStripMenuItem,
+                                main.LoadFilesToolStripMenuItem, main.CopyUsernameToolStripMenuItem, main.CopyWebsiteUrlToolStripMenuItem,
+                                main.UpToolStripMenuItem, main.DowdToolStripMenuItem}
+                   For i = 0 To 10
+                       For Each shown In {True, False, True}
+                           boxes(i).Checked = shown
+                           Assert.Equal(shown, items(i).Available)
+                           Assert.Equal(shown, Settings("m" & (i + 1)))
+                       Next
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlwaysOnTopWindows7FeaturesAndBalloonTips()
+        Ui.Run(Sub()
+                   Dim form = OpenSettings()
+                   form.CheckBox1.Checked = True
+                   Assert.True(Settings.top)
+                   Assert.True(Forms.Loggedin.TopMost)
+                   form.CheckBox1.Checked = False
+                   Assert.False(Settings.top)
+                   Assert.False(Forms.Loggedin.TopMost)
+
+                   form.CheckBox18.Checked = True
+                   Assert.False(form.CheckBox18.Checked)
+                   Assert.False(Settings.win7)
+                   Assert.Equal("Unsupported system!", Forms.Loggedin.NotifyIcon1.BalloonTipTitle)
+
+                   form.CheckBox20.Checked = False
+                   Assert.False(Settings.balloon)
+                   form.CheckBox20.Checked = True
+                   Assert.True(Settings.balloon)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheAutomaticBackupNeedsAFolderAndTheDefaultFolderIsCreated()
+        Ui.Run(Sub()
+                   Dim form = OpenSettings()
+                   form.CheckBox19.Checked = True
+                   Assert.False(form.CheckBox19.Checked)
+                   Assert.False(Settings.autoback)
+                   Assert.Equal("No folder selected!", Forms.Loggedin.NotifyIcon1.BalloonTipTitle)
+
+                   form.TextBox8.Text = IO.Path.GetTempPath()
+                   form.CheckBox19.Checked = True
+                   Assert.True(Settings.autoback)
+                   Assert.Equal(IO.Path.GetTempPath(), Settings.plek)
+                   Assert.Equal(CStr(Now.Month), Settings.month)
+
+                   form.Button20.PerformClick()
+                   Assert.Equal("Folder created!", Forms.Loggedin.NotifyIcon1.BalloonTipTitle)
+                   Assert.Equal("C:\Locky Backup Folder", Settings.plek)
+               End Sub)
+    End Sub
+End Class
