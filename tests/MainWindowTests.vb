@@ -104,8 +104,25 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (display As IntPtr) As IntPtr
+    Private Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XChangeProperty Lib "libX11.so.6" (display As IntPtr, window As IntPtr, [property] As IntPtr, type As IntPtr, format As Integer, mode As Integer, ByRef data As IntPtr, count As Integer) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (display As IntPtr) As Integer
+
+    ''' <summary>
+    ''' Does what a window manager does for the window that gets the focus: names it on the root
+    ''' window as the active one, where Mono's SendKeys looks. The test display has no window manager.
+    ''' </summary>
+    Private Shared Sub Activate(window As Form)
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim handle = window.Handle
+        XChangeProperty(display, XDefaultRootWindow(display), XInternAtom(display, "_NET_ACTIVE_WINDOW", False), XInternAtom(display, "WINDOW", False), 32, 0, handle, 1)
+        XCloseDisplay(display)
+    End Sub
+
     <Fact>
-    Public Sub TheCountdownStartsAtTheSavedCopyValueAndEndsAtZero()
+    Public Sub TheCountdownTypesUsernameTabAndPasswordIntoTheFocusedBox()
         Ui.Run(Sub()
                    Settings.balloon = False
                    Dim main = ShowThreeEntries()
@@ -114,8 +131,22 @@ Public Class MainWindowTests
                    Assert.Equal(2D, Settings.copy)
                    main.Button7.PerformClick()
                    Assert.Equal("2", main.Button7.Text)
-                   Ui.WaitUntil(Function() main.Button7.Text = "1")
-                   Ui.WaitUntil(Function() Not main.Timer4.Enabled)
+
+                   ' A window of another program, with its own message loop, has the focus.
+                   Dim target As New Form()
+                   Dim user As New TextBox()
+                   Dim pass As New TextBox() With {.Top = 30}
+                   target.Controls.AddRange({user, pass})
+                   AddHandler target.Shown, Sub()
+                                                Activate(target)
+                                                user.Focus()
+                                            End Sub
+                   AddHandler pass.TextChanged, Sub() If pass.Text = "pc" Then target.Close()
+                   Dim giveUp As New System.Windows.Forms.Timer() With {.Interval = 10000, .Enabled = True}
+                   AddHandler giveUp.Tick, Sub() target.Close()
+                   target.ShowDialog()
+                   Assert.Equal({"cat", "pc"}, {user.Text, pass.Text})
+                   Assert.False(main.Timer4.Enabled)
                    Assert.StartsWith("Copy", main.Button7.Text)
                End Sub)
     End Sub
