@@ -32,10 +32,7 @@ Public Class AddpassTests
     <Fact>
     Public Sub ChangeReplacesTheSelectedRowOnly()
         Ui.Run(Sub()
-                   Settings.strings = List("ann", "bob")
-                   Settings.strings2 = List("a.example", "b.example")
-                   Settings.strings3 = List("pa", "pb")
-                   Settings.bar = List("--", "--")
+                   Ui.SaveTwoEntries()
                    Dim main = Forms.Loggedin
                    main.Show()
                    main.ListBox2.SelectedIndex = 1

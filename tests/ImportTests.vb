@@ -1,13 +1,5 @@
 Public Class ImportTests
 
-    Private Shared Sub ShowTwoEntries()
-        Settings.strings = List("ann", "bob")
-        Settings.strings2 = List("a.example", "b.example")
-        Settings.strings3 = List("pa", "pb")
-        Settings.bar = List("--", "--")
-        Forms.Loggedin.Show()
-    End Sub
-
     Private Shared Sub ClearAndImport(file As String)
         Dim main = Forms.Loggedin
         main.ClearAllToolStripMenuItem1.PerformClick()
@@ -25,7 +17,8 @@ Public Class ImportTests
     Public Sub AnExportImportsAsTheSameEntries()
         Ui.Run(Sub()
                    Settings.Regel = "--"
-                   ShowTwoEntries()
+                   Ui.SaveTwoEntries()
+                   Forms.Loggedin.Show()
                    Dim file = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".Locky")
                    Ui.AnswerDialogs("Save", file)
                    Forms.Loggedin.OpenInTextFileToolStripMenuItem.PerformClick()
@@ -43,7 +36,8 @@ Public Class ImportTests
         Ui.Run(Sub()
                    Settings.autoback = True
                    Settings.plek = folder
-                   ShowTwoEntries()
+                   Ui.SaveTwoEntries()
+                   Forms.Loggedin.Show()
                    ClearAndImport(IO.Directory.GetFiles(folder).Single())
                End Sub)
         IO.Directory.Delete(folder, True)

@@ -5,10 +5,7 @@ Public Class LoginTests
         Ui.Run(Sub()
                    Settings.nopass = False
                    Settings.pwd = "secret"
-                   Settings.strings = List("ann", "bob")
-                   Settings.strings2 = List("a.example", "b.example")
-                   Settings.strings3 = List("pa", "pb")
-                   Settings.bar = List("--", "--")
+                   Ui.SaveTwoEntries()
                    Dim login = Forms.textpassword
                    login.Show()
                    login.TextBox1.Text = "wrong"

@@ -3,10 +3,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub TheNewSeparatorLineIsWhatTheExportWritesAfterEachEntry()
         Ui.Run(Sub()
-                   Settings.strings = List("ann", "bob")
-                   Settings.strings2 = List("a.example", "b.example")
-                   Settings.strings3 = List("pa", "pb")
-                   Settings.bar = List("--", "--")
+                   Ui.SaveTwoEntries()
                    Dim main = Forms.Loggedin
                    main.Show()
                    main.HelpToolStripMenuItem.PerformClick()

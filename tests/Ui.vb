@@ -25,6 +25,14 @@ Friend Module Ui
         Return result
     End Function
 
+    ''' <summary>Two saved entries, as Loggedin loads them: a.example/ann/pa and b.example/bob/pb.</summary>
+    Friend Sub SaveTwoEntries()
+        Settings.strings = List("ann", "bob")
+        Settings.strings2 = List("a.example", "b.example")
+        Settings.strings3 = List("pa", "pb")
+        Settings.bar = List("--", "--")
+    End Sub
+
     Friend Function Items(list As ListBox) As String()
         Return list.Items.Cast(Of String)().ToArray()
     End Function
