@@ -34,8 +34,8 @@ Partial Public Class Loggedin
                                     If ListBox2.Items.Count >= 0 Then
                                         ' Example: with row 3 selected, index is 2. A copy is
                                         ' inserted at 2, the old row (pushed down to 4) is
-                                        ' removed, and row 2 is selected. With row 0 or no selection, index is below 0
-                                        ' and this list is left alone.
+                                        ' removed, and row 2 is selected. With row 0 or no
+                                        ' selection, index is below 0 and this list is left alone.
                                         index = ListBox2.SelectedIndex - 1
                                         If index >= 0 Then
                                             ListBox2.Items.Insert(index, ListBox2.SelectedItem)
