@@ -9,7 +9,7 @@ Public Class lock1
 
     ''' <summary>
     ''' The login while My.Settings.one is True: only the advanced password opens Loggedin. This form
-    ''' stays the main form, hidden, so that closing Loggedin (which closes this one) ends the program.
+    ''' stays open, hidden; Locky ends when all its forms have closed, and closing Loggedin closes this one.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" And TextBox1.Text = My.Settings.advpwd Then

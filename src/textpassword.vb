@@ -8,8 +8,8 @@ Public Class textpassword
     End Sub
 
     ''' <summary>
-    ''' Without a password Locky goes straight on. This form stays the main form, hidden, so that
-    ''' closing Loggedin (which closes this one) ends the program.
+    ''' Without a password Locky goes straight on. This form stays open, hidden; Locky ends when all
+    ''' its forms have closed, and closing Loggedin closes this one.
     ''' </summary>
     Private Sub textpassword_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If My.Settings.nopass = True Then
@@ -19,7 +19,7 @@ Public Class textpassword
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If TextBox1.Text <> "" And TextBox1.Text = My.Settings.pwd Then
+        If TextBox1.Text = My.Settings.pwd Then
             TextBox1.Text = ""
             Loggedin.Show()
             Me.Hide()

@@ -8,8 +8,10 @@ Public Class LoginTests
                    Ui.SaveTwoEntries()
                    Dim login = Forms.textpassword
                    login.Show()
-                   login.TextBox1.Text = "wrong"
-                   login.Button1.PerformClick()
+                   For Each wrong In {"wrong", ""}
+                       login.TextBox1.Text = wrong
+                       login.Button1.PerformClick()
+                   Next
                    Dim main = Forms.Loggedin
                    Assert.False(main.Visible)
                    Assert.True(login.Label2.Visible)
@@ -23,6 +25,18 @@ Public Class LoginTests
                    Assert.Equal({"pa", "pb"}, Items(main.ListBox3))
                    main.ListBox2.SelectedIndex = 1
                    Assert.Equal({"b.example", "bob", "pb"}, {main.TextBox2.Text, main.TextBox1.Text, main.TextBox3.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptySavedTextPasswordLetsTheEmptyBoxIn()
+        Ui.Run(Sub()
+                   Settings.nopass = False
+                   Settings.pwd = ""
+                   Dim login = Forms.textpassword
+                   login.Show()
+                   login.Button1.PerformClick()
+                   Assert.True(Forms.Loggedin.Visible)
                End Sub)
     End Sub
 End Class

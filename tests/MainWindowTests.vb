@@ -169,15 +169,36 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ClosingWithAskToSaveSavesTheListsOnYes()
+    Public Sub ClosingWithAskToSaveKeepsLockyRunningOnCancelAndSavesOnYes()
         Ui.Run(Sub()
                    Settings.resave = True
-                   Dim main = ShowThreeEntries()
-                   main.ListBox2.SelectedIndex = 0
-                   main.remove.PerformClick()
-                   Ui.AnswerDialogs("Yes")
-                   main.Close()
-                   Assert.True(main.IsDisposed)
+                   Settings.strings = List("ann", "bob", "cat")
+                   Settings.strings2 = List("a.example", "b.example", "c.example")
+                   Settings.strings3 = List("pa", "pb", "pc")
+                   Settings.bar = List("-a-", "-b-", "-c-")
+                   Dim steps As New System.Windows.Forms.Timer() With {.Interval = 500, .Enabled = True}
+                   Dim cancelled = False
+                   AddHandler steps.Tick, Sub()
+                                              Dim main = Forms.Loggedin
+                                              If Not main.Visible Then Return
+                                              If Not cancelled Then
+                                                  main.ListBox2.SelectedIndex = 0
+                                                  main.remove.PerformClick()
+                                                  Ui.AnswerDialogs("Cancel")
+                                                  main.Close()
+                                                  cancelled = True
+                                              Else
+                                                  steps.Stop()
+                                                  Ui.AnswerDialogs("Yes")
+                                                  main.Close()
+                                              End If
+                                          End Sub
+                   Dim giveUp As New System.Windows.Forms.Timer() With {.Interval = 15000, .Enabled = True}
+                   AddHandler giveUp.Tick, Sub() Application.ExitThread()
+                   ' The program's own start: the login, then Loggedin, until every form has closed.
+                   Dim app As New Evdelor.My.MyApplication()
+                   app.Run({})
+                   Assert.True(cancelled)
                    Assert.Equal({"b.example", "c.example"}, Settings.strings2.Cast(Of String)())
                End Sub)
     End Sub
