@@ -328,10 +328,10 @@ Partial Public Class Loggedin
                 End If
                 Try
                     CheckBox1.Checked = True
-                    ListBox1.Items.Remove(ListBox1.SelectedItem)
-                    ListBox2.Items.Remove(ListBox2.SelectedItem)
-                    ListBox3.Items.Remove(ListBox3.SelectedItem)
-                    ListBox4.Items.Remove(ListBox4.SelectedItem)
+                    ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+                    ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
+                    ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
+                    ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
                     CheckBox1.Checked = False
                     ListBox1.SelectedIndex = 0
                     Me.Text = "Locky (" & My.Settings.username & ")"
@@ -370,10 +370,10 @@ Partial Public Class Loggedin
             End If
             Try
                 CheckBox1.Checked = True
-                ListBox1.Items.Remove(ListBox1.SelectedItem)
-                ListBox2.Items.Remove(ListBox2.SelectedItem)
-                ListBox3.Items.Remove(ListBox3.SelectedItem)
-                ListBox4.Items.Remove(ListBox4.SelectedItem)
+                ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
+                ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
+                ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
+                ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
                 CheckBox1.Checked = False
                 ListBox1.SelectedIndex = 0
                 Me.Text = "Locky (" & My.Settings.username & ")"

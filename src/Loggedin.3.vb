@@ -181,6 +181,7 @@ Partial Public Class Loggedin
             On Error Resume Next
             ListBox3.SelectedIndex = ListBox1.SelectedIndex
             On Error Resume Next
+            ListBox4.SelectedIndex = ListBox1.SelectedIndex
         End If
         If ListBox2.SelectedIndex = ListBox3.SelectedIndex Then
             If ListBox1.SelectedIndex = ListBox3.SelectedIndex Then
@@ -404,6 +405,7 @@ Partial Public Class Loggedin
             On Error Resume Next
             ListBox1.SelectedIndex = ListBox3.SelectedIndex
             On Error Resume Next
+            ListBox4.SelectedIndex = ListBox3.SelectedIndex
         End If
         If ListBox2.SelectedIndex = ListBox3.SelectedIndex Then
             If ListBox1.SelectedIndex = ListBox3.SelectedIndex Then

@@ -44,20 +44,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub RemoveRemoveAllAndSaveThenReload()
+    Public Sub RemoveTakesTheSelectedRowOfEveryListRemoveAllAndSaveThenReload()
         Ui.Run(Sub()
-                   Dim main = ShowThreeEntries()
-                   main.ListBox2.SelectedIndex = 1
+                   ' c.example shares its username and password with a.example.
+                   Settings.strings = List("ann", "bob", "ann")
+                   Settings.strings2 = List("a.example", "b.example", "c.example")
+                   Settings.strings3 = List("pa", "pb", "pa")
+                   Settings.bar = List("-a-", "-b-", "-c-")
+                   Dim main = Forms.Loggedin
+                   main.Show()
+                   main.ListBox2.SelectedIndex = 2
                    main.remove.PerformClick()
-                   AssertRows(main, "a", "c")
+                   AssertRows(main, "a", "b")
+                   main.remove.PerformClick()
+                   AssertRows(main, "b")
+                   Assert.Equal({0, 0, 0, 0}, {main.ListBox1.SelectedIndex, main.ListBox2.SelectedIndex, main.ListBox3.SelectedIndex, main.ListBox4.SelectedIndex})
                    main.Button1.PerformClick()
-                   Assert.Equal({"ann", "cat"}, Settings.strings.Cast(Of String)())
-                   Assert.Equal({"-a-", "-c-"}, Settings.bar.Cast(Of String)())
+                   Assert.Equal({"bob"}, Settings.strings.Cast(Of String)())
+                   Assert.Equal({"-b-"}, Settings.bar.Cast(Of String)())
 
                    main.ClearAllToolStripMenuItem1.PerformClick()
                    AssertRows(main)
                    main.ReloadToolStripMenuItem.PerformClick()
-                   AssertRows(main, "a", "c")
+                   AssertRows(main, "b")
                End Sub)
     End Sub
 
