@@ -81,7 +81,8 @@ Partial Class Loggedin
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button7 = New System.Windows.Forms.Button()
-        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        ' Minimum is set before the WithEvents field is assigned, so that no ValueChanged saves over My.Settings.copy.
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown() With {.Maximum = 60, .Minimum = 1}
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -644,11 +645,8 @@ Partial Class Loggedin
         '
         Me.NumericUpDown1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.NumericUpDown1.Location = New System.Drawing.Point(596, 222)
-        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
-        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
-        Me.NumericUpDown1.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'CheckBox2
         '

@@ -161,6 +161,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub BuildingTheMainWindowKeepsTheSavedCountdownLength()
+        Ui.Run(Sub()
+                   Settings.copy = 3
+                   Dim main = Forms.Loggedin
+                   main.Show()
+                   Assert.Equal(3D, main.NumericUpDown1.Value)
+                   Assert.Equal(3D, Settings.copy)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveAsStandardInfoAndHideAndShowThePasswords()
         Ui.Run(Sub()
                    Dim main = ShowThreeEntries()
