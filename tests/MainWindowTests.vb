@@ -1,10 +1,14 @@
 Public Class MainWindowTests
 
-    Private Shared Function ShowThreeEntries() As Evdelor.Loggedin
+    Private Shared Sub SaveThreeEntries()
         Settings.strings = List("ann", "bob", "cat")
         Settings.strings2 = List("a.example", "b.example", "c.example")
         Settings.strings3 = List("pa", "pb", "pc")
         Settings.bar = List("-a-", "-b-", "-c-")
+    End Sub
+
+    Private Shared Function ShowThreeEntries() As Evdelor.Loggedin
+        SaveThreeEntries()
         Dim main = Forms.Loggedin
         main.Show()
         Return main
@@ -192,10 +196,7 @@ Public Class MainWindowTests
     Public Sub ClosingWithAskToSaveKeepsLockyRunningOnCancelAndSavesOnYes()
         Ui.Run(Sub()
                    Settings.resave = True
-                   Settings.strings = List("ann", "bob", "cat")
-                   Settings.strings2 = List("a.example", "b.example", "c.example")
-                   Settings.strings3 = List("pa", "pb", "pc")
-                   Settings.bar = List("-a-", "-b-", "-c-")
+                   SaveThreeEntries()
                    Dim steps As New System.Windows.Forms.Timer() With {.Interval = 500, .Enabled = True}
                    Dim cancelled = False
                    AddHandler steps.Tick, Sub()
