@@ -22,6 +22,7 @@ Public Class coppy
                 My.Forms.Loggedin.NotifyIcon1.ShowBalloonTip(0)
 
                 Me.Close()
+                Exit Sub
             End If
         Else
             If My.Settings.balloon = True Then
@@ -30,6 +31,7 @@ Public Class coppy
                 My.Forms.Loggedin.NotifyIcon1.BalloonTipText = TextBox1.Text
                 My.Forms.Loggedin.NotifyIcon1.ShowBalloonTip(0)
                 Me.Close()
+                Exit Sub
             End If
         End If
         Me.BackColor = My.Settings.bgcolor

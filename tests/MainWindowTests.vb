@@ -112,8 +112,17 @@ Public Class MainWindowTests
 
                    main.CheckBox2.Checked = True
                    main.LoadFilesToolStripMenuItem.PerformClick()
+                   box = Forms.coppy
                    Assert.Equal("pb", Clipboard.GetText())
-                   Assert.True(Forms.coppy.TextBox2.Visible)
+                   Assert.True(box.TextBox2.Visible)
+                   Ui.WaitUntil(Function() box.IsDisposed)
+
+                   ' Always on top with balloon tips: the box closes in its own Load, Loggedin stays on top.
+                   Settings.top = True
+                   Settings.balloon = True
+                   main.TopMost = True
+                   main.CopyUsernameToolStripMenuItem.PerformClick()
+                   Assert.True(main.TopMost)
                End Sub)
     End Sub
 
