@@ -68,6 +68,7 @@ Partial Public Class Loggedin
         If My.Settings.show = True Then
             CheckBox2.Checked = True
         End If
+        If e.Cancel Then Exit Sub
         Addpass.Close()
         coppy.Close()
         setInfo.Close()
@@ -333,7 +334,7 @@ Partial Public Class Loggedin
                     ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
                     ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
                     CheckBox1.Checked = False
-                    ListBox1.SelectedIndex = 0
+                    If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
                     Me.Text = "Locky (" & My.Settings.username & ")"
                     If (My.Settings.balloon = True) Then
                         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
@@ -375,7 +376,7 @@ Partial Public Class Loggedin
                 ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
                 ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
                 CheckBox1.Checked = False
-                ListBox1.SelectedIndex = 0
+                If ListBox1.Items.Count > 0 Then ListBox1.SelectedIndex = 0
                 Me.Text = "Locky (" & My.Settings.username & ")"
                 If (My.Settings.balloon = True) Then
                     NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info

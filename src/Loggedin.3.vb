@@ -290,7 +290,7 @@ Partial Public Class Loggedin
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox2.SelectedIndexChanged
-        If ListBox2.SelectedIndex = -1 Then
+        If ListBox2.SelectedIndex = -1 And ListBox2.Items.Count > 0 Then
             ListBox2.SelectedIndex = 0
         End If
         If CheckBox1.Checked = False Then
@@ -564,7 +564,7 @@ Partial Public Class Loggedin
                 Process.Start(TextBox2.Text)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Error opening website!")
         End Try
     End Sub
 
