@@ -78,11 +78,11 @@ Partial Public Class Loggedin
                                             ListBox5.SelectedIndex = index5
                                         End If
                                     End If
-                                    ' This line is only reached when no list threw. If one throws,
-                                    ' the empty Catch ends the move part-way, later lists keep
-                                    ' their old order, and CheckBox1 stays checked.
+                                    ' If a list throws, the Catch ends the move part-way and later
+                                    ' lists keep their old order.
                                     CheckBox1.Checked = False
                                 Catch ex As Exception
+                                    CheckBox1.Checked = False
                                 End Try
 
                             Else
@@ -135,9 +135,10 @@ Partial Public Class Loggedin
                                         ' copy is inserted at 5, below the original, so the
                                         ' original stays at 3. Removing row 3 then leaves the copy
                                         ' at 4, which becomes the selection. On the last row,
-                                        ' index equals Count and the list is left alone.
+                                        ' index equals Count, and with no selection it is 0: the
+                                        ' list is left alone.
                                         index = ListBox1.SelectedIndex + 1
-                                        If index <= ListBox1.Items.Count - 1 Then
+                                        If index > 0 And index <= ListBox1.Items.Count - 1 Then
                                             ListBox1.Items.Insert(index + 1, ListBox1.SelectedItem)
                                             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
                                             ListBox1.SelectedIndex = index
@@ -146,7 +147,7 @@ Partial Public Class Loggedin
 
                                     If ListBox2.Items.Count > 0 Then
                                         index2 = ListBox2.SelectedIndex + 1
-                                        If index2 <= ListBox2.Items.Count - 1 Then
+                                        If index2 > 0 And index2 <= ListBox2.Items.Count - 1 Then
                                             ListBox2.Items.Insert(index2 + 1, ListBox2.SelectedItem)
                                             ListBox2.Items.RemoveAt(ListBox2.SelectedIndex)
                                             ListBox2.SelectedIndex = index2
@@ -154,7 +155,7 @@ Partial Public Class Loggedin
                                     End If
                                     If ListBox3.Items.Count > 0 Then
                                         index3 = ListBox3.SelectedIndex + 1
-                                        If index3 <= ListBox3.Items.Count - 1 Then
+                                        If index3 > 0 And index3 <= ListBox3.Items.Count - 1 Then
                                             ListBox3.Items.Insert(index3 + 1, ListBox3.SelectedItem)
                                             ListBox3.Items.RemoveAt(ListBox3.SelectedIndex)
                                             ListBox3.SelectedIndex = index3
@@ -162,7 +163,7 @@ Partial Public Class Loggedin
                                     End If
                                     If ListBox4.Items.Count > 0 Then
                                         index4 = ListBox4.SelectedIndex + 1
-                                        If index4 <= ListBox4.Items.Count - 1 Then
+                                        If index4 > 0 And index4 <= ListBox4.Items.Count - 1 Then
                                             ListBox4.Items.Insert(index4 + 1, ListBox4.SelectedItem)
                                             ListBox4.Items.RemoveAt(ListBox4.SelectedIndex)
                                             ListBox4.SelectedIndex = index4
@@ -170,16 +171,15 @@ Partial Public Class Loggedin
                                     End If
                                     If ListBox5.Items.Count > 0 Then
                                         index5 = ListBox5.SelectedIndex + 1
-                                        If index5 <= ListBox5.Items.Count - 1 Then
+                                        If index5 > 0 And index5 <= ListBox5.Items.Count - 1 Then
                                             ListBox5.Items.Insert(index5 + 1, ListBox5.SelectedItem)
                                             ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
                                             ListBox5.SelectedIndex = index5
                                         End If
                                     End If
-                                    ' As with the upward move, an exception skips this line and
-                                    ' leaves CheckBox1 checked.
                                     CheckBox1.Checked = False
                                 Catch ex As Exception
+                                    CheckBox1.Checked = False
                                 End Try
 
                             Else
