@@ -59,6 +59,7 @@ Partial Public Class Loggedin
             Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
             Dim reader As New StreamReader(response.GetResponseStream())
             Dim myQuoteOfTheDay As String = reader.ReadToEnd()
+            response.Close()
             If myQuoteOfTheDay.Contains(Application.ProductVersion) Then
                 If My.Settings.balloon Then
                     NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
@@ -94,6 +95,8 @@ Partial Public Class Loggedin
                 NotifyIcon1.BalloonTipTitle = "Eror checking for updates try again!"
                 NotifyIcon1.BalloonTipText = "Try again or check http://www.lockyapp.example"
                 NotifyIcon1.ShowBalloonTip(0)
+            Else
+                MsgBox("Try again or check http://www.lockyapp.example", MsgBoxStyle.Exclamation, "Eror checking for updates try again!")
             End If
             If My.Settings.win7 = True Then
                 TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
@@ -165,12 +168,14 @@ Partial Public Class Loggedin
                         TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
                     End If
                 Catch ex As Exception
-
+                    Me.Text = "Locky (" & My.Settings.username & ")"
                     If My.Settings.balloon = True Then
                         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
                         NotifyIcon1.BalloonTipTitle = "Error exporting!"
                         NotifyIcon1.BalloonTipText = "All your passwords have failed to export."
                         NotifyIcon1.ShowBalloonTip(0)
+                    Else
+                        MsgBox("All your passwords have failed to export.", MsgBoxStyle.Exclamation, "Error exporting!")
                     End If
                     If My.Settings.win7 = True Then
                         TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
@@ -228,7 +233,7 @@ Partial Public Class Loggedin
                     TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
                 End If
             Catch ex As Exception
-
+                Me.Text = "Locky (" & My.Settings.username & ")"
                 If My.Settings.balloon = True Then
                     NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
                     NotifyIcon1.BalloonTipTitle = "Error exporting!"
@@ -274,10 +279,11 @@ Partial Public Class Loggedin
             Dim r As New StreamReader(oFile.FileName)
             Dim str As String
             str = r.ReadToEnd
+            r.Close()
             Dim lns() As String
             lns = str.Replace(Chr(13), "").Split(Chr(10))
             ListBox5.Items.AddRange(lns)
-            Do
+            Do While ListBox5.Items.Count >= 4
                 ListBox5.SelectedIndex = 0
                 ListBox2.Items.Add(ListBox5.SelectedItem)
                 ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
@@ -290,8 +296,7 @@ Partial Public Class Loggedin
                 ListBox5.SelectedIndex = 0
                 ListBox4.Items.Add(ListBox5.SelectedItem)
                 ListBox5.Items.RemoveAt(ListBox5.SelectedIndex)
-            Loop Until ListBox5.Items.Count = 1
-            r.Close()
+            Loop
             ListBox5.Items.Clear()
             If My.Settings.balloon = True Then
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
@@ -308,6 +313,8 @@ Partial Public Class Loggedin
                 NotifyIcon1.BalloonTipTitle = "Error importing!"
                 NotifyIcon1.BalloonTipText = "All your new passwords have failed to import."
                 NotifyIcon1.ShowBalloonTip(0)
+            Else
+                MsgBox("All your new passwords have failed to import.", MsgBoxStyle.Exclamation, "Error importing!")
             End If
             If My.Settings.win7 = True Then
                 TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.NoProgress)
