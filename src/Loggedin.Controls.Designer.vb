@@ -10,7 +10,7 @@ Partial Class Loggedin
     Friend WithEvents AddNewPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DowdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListBox2 As System.Windows.Forms.ListBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox

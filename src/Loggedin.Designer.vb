@@ -8,7 +8,7 @@ Partial Class Loggedin
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.PToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasswordsMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReloadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenInTextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoadTextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -34,11 +34,11 @@ Partial Class Loggedin
         Me.RemoveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsStandardInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LoadFilesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyPasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyUsernameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyWebsiteUrlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DowdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DownToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ShowLockyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpCenterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -112,18 +112,18 @@ Partial Class Loggedin
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PToolStripMenuItem, Me.ChanceLockyPassToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripTextBox1, Me.ToolStripMenuItem2})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PasswordsMenuToolStripMenuItem, Me.ChanceLockyPassToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripTextBox1, Me.ToolStripMenuItem2})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(640, 24)
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'PToolStripMenuItem
+        'PasswordsMenuToolStripMenuItem
         '
-        Me.PToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReloadToolStripMenuItem, Me.OpenInTextFileToolStripMenuItem, Me.LoadTextFileToolStripMenuItem, Me.ToolStripSeparator1, Me.ClearAllToolStripMenuItem})
-        Me.PToolStripMenuItem.Name = "PToolStripMenuItem"
-        Me.PToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
-        Me.PToolStripMenuItem.Text = "Passwords"
+        Me.PasswordsMenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReloadToolStripMenuItem, Me.OpenInTextFileToolStripMenuItem, Me.LoadTextFileToolStripMenuItem, Me.ToolStripSeparator1, Me.ClearAllToolStripMenuItem})
+        Me.PasswordsMenuToolStripMenuItem.Name = "PasswordsMenuToolStripMenuItem"
+        Me.PasswordsMenuToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.PasswordsMenuToolStripMenuItem.Text = "Passwords"
         '
         'ReloadToolStripMenuItem
         '
@@ -242,7 +242,7 @@ Partial Class Loggedin
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChangeSelectedToolStripMenuItem, Me.AddNewPasswordToolStripMenuItem, Me.SaveToolStripMenuItem, Me.RemoveToolStripMenuItem, Me.SaveAsStandardInfoToolStripMenuItem, Me.OpenWebsiteToolStripMenuItem, Me.LoadFilesToolStripMenuItem, Me.CopyUsernameToolStripMenuItem, Me.CopyWebsiteUrlToolStripMenuItem, Me.UpToolStripMenuItem, Me.DowdToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChangeSelectedToolStripMenuItem, Me.AddNewPasswordToolStripMenuItem, Me.SaveToolStripMenuItem, Me.RemoveToolStripMenuItem, Me.SaveAsStandardInfoToolStripMenuItem, Me.OpenWebsiteToolStripMenuItem, Me.CopyPasswordToolStripMenuItem, Me.CopyUsernameToolStripMenuItem, Me.CopyWebsiteUrlToolStripMenuItem, Me.UpToolStripMenuItem, Me.DownToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(201, 246)
         '
@@ -282,11 +282,11 @@ Partial Class Loggedin
         Me.OpenWebsiteToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.OpenWebsiteToolStripMenuItem.Text = "Open website"
         '
-        'LoadFilesToolStripMenuItem
+        'CopyPasswordToolStripMenuItem
         '
-        Me.LoadFilesToolStripMenuItem.Name = "LoadFilesToolStripMenuItem"
-        Me.LoadFilesToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
-        Me.LoadFilesToolStripMenuItem.Text = "Copy password"
+        Me.CopyPasswordToolStripMenuItem.Name = "CopyPasswordToolStripMenuItem"
+        Me.CopyPasswordToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.CopyPasswordToolStripMenuItem.Text = "Copy password"
         '
         'CopyUsernameToolStripMenuItem
         '
@@ -306,11 +306,11 @@ Partial Class Loggedin
         Me.UpToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
         Me.UpToolStripMenuItem.Text = "Up"
         '
-        'DowdToolStripMenuItem
+        'DownToolStripMenuItem
         '
-        Me.DowdToolStripMenuItem.Name = "DowdToolStripMenuItem"
-        Me.DowdToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
-        Me.DowdToolStripMenuItem.Text = "Down"
+        Me.DownToolStripMenuItem.Name = "DownToolStripMenuItem"
+        Me.DownToolStripMenuItem.Size = New System.Drawing.Size(200, 22)
+        Me.DownToolStripMenuItem.Text = "Down"
         '
         'ContextMenuStrip2
         '
@@ -912,7 +912,7 @@ Partial Class Loggedin
     Friend WithEvents ClearAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordsMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangeLockyPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AdvancedPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -939,7 +939,7 @@ Partial Class Loggedin
     Friend WithEvents ListBox6 As System.Windows.Forms.ListBox
     Friend WithEvents ListBox5 As System.Windows.Forms.ListBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents LoadFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyUsernameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyWebsiteUrlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

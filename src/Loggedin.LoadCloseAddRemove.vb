@@ -196,9 +196,9 @@ Partial Public Class Loggedin
         End If
 
         If My.Settings.m7 = True Then
-            LoadFilesToolStripMenuItem.Visible = True
+            CopyPasswordToolStripMenuItem.Visible = True
         Else
-            LoadFilesToolStripMenuItem.Visible = False
+            CopyPasswordToolStripMenuItem.Visible = False
         End If
 
         If My.Settings.m8 = True Then
@@ -220,9 +220,9 @@ Partial Public Class Loggedin
         End If
 
         If My.Settings.m11 = True Then
-            DowdToolStripMenuItem.Visible = True
+            DownToolStripMenuItem.Visible = True
         Else
-            DowdToolStripMenuItem.Visible = False
+            DownToolStripMenuItem.Visible = False
         End If
 
         If My.Settings.lost = True Then

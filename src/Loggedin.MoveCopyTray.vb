@@ -278,7 +278,7 @@ Partial Public Class Loggedin
     ''' Copies the whole of TextBox3 to the clipboard. coppy.TextBox2 is shown only while CheckBox2
     ''' is checked.
     ''' </summary>
-    Private Sub LoadFilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadFilesToolStripMenuItem.Click
+    Private Sub CopyPasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyPasswordToolStripMenuItem.Click
         If CheckBox2.Checked = True Then
             coppy.TextBox2.Visible = True
             TextBox3.SelectAll()
@@ -329,7 +329,7 @@ Partial Public Class Loggedin
         Button5.PerformClick()
     End Sub
 
-    Private Sub DowdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DowdToolStripMenuItem.Click
+    Private Sub DownToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownToolStripMenuItem.Click
         Button6.PerformClick()
     End Sub
 

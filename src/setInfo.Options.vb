@@ -89,10 +89,10 @@ Partial Public Class setInfo
 
     Private Sub CheckBox8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.CheckedChanged
         If CheckBox8.Checked = True Then
-            Loggedin.LoadFilesToolStripMenuItem.Visible = True
+            Loggedin.CopyPasswordToolStripMenuItem.Visible = True
             My.Settings.m7 = True
         Else
-            Loggedin.LoadFilesToolStripMenuItem.Visible = False
+            Loggedin.CopyPasswordToolStripMenuItem.Visible = False
             My.Settings.m7 = False
         End If
     End Sub
@@ -128,10 +128,10 @@ Partial Public Class setInfo
 
     Private Sub CheckBox13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
         If CheckBox13.Checked = True Then
-            Loggedin.DowdToolStripMenuItem.Visible = True
+            Loggedin.DownToolStripMenuItem.Visible = True
             My.Settings.m11 = True
         Else
-            Loggedin.DowdToolStripMenuItem.Visible = False
+            Loggedin.DownToolStripMenuItem.Visible = False
             My.Settings.m11 = False
         End If
     End Sub

@@ -111,7 +111,7 @@ Public Class MainWindowTests
                    Ui.WaitUntil(Function() box.IsDisposed)
 
                    main.CheckBox2.Checked = True
-                   main.LoadFilesToolStripMenuItem.PerformClick()
+                   main.CopyPasswordToolStripMenuItem.PerformClick()
                    box = Forms.coppy
                    Assert.Equal("pb", Clipboard.GetText())
                    Assert.True(box.TextBox2.Visible)

@@ -81,8 +81,8 @@ Public Class SettingsWindowTests
                                 form.CheckBox8, form.CheckBox9, form.CheckBox14, form.CheckBox12, form.CheckBox13}
                    Dim items As ToolStripItem() = {main.ChangeSelectedToolStripMenuItem, main.AddNewPasswordToolStripMenuItem, main.SaveToolStripMenuItem,
                                 main.RemoveToolStripMenuItem, main.SaveAsStandardInfoToolStripMenuItem, main.OpenWebsiteToolStripMenuItem,
-                                main.LoadFilesToolStripMenuItem, main.CopyUsernameToolStripMenuItem, main.CopyWebsiteUrlToolStripMenuItem,
-                                main.UpToolStripMenuItem, main.DowdToolStripMenuItem}
+                                main.CopyPasswordToolStripMenuItem, main.CopyUsernameToolStripMenuItem, main.CopyWebsiteUrlToolStripMenuItem,
+                                main.UpToolStripMenuItem, main.DownToolStripMenuItem}
                    For i = 0 To 10
                        For Each shown In {True, False, True}
                            boxes(i).Checked = shown
