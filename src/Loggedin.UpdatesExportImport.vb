@@ -58,9 +58,9 @@ Partial Public Class Loggedin
             Dim request As HttpWebRequest = DirectCast(WebRequest.Create("http://downloads.lockyapp.example/Locky-version.txt"), HttpWebRequest)
             Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
             Dim reader As New StreamReader(response.GetResponseStream())
-            Dim myQuoteOfTheDay As String = reader.ReadToEnd()
+            Dim latestVersion As String = reader.ReadToEnd()
             response.Close()
-            If myQuoteOfTheDay.Contains(Application.ProductVersion) Then
+            If latestVersion.Contains(Application.ProductVersion) Then
                 If My.Settings.balloon Then
                     NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
                     NotifyIcon1.BalloonTipTitle = "Check for updates complete!"
@@ -339,27 +339,27 @@ Partial Public Class Loggedin
             ListBox3.Items.Clear()
             ListBox4.Items.Clear()
 
-            Dim strSomething As String
-            For Each strSomething In My.Settings.strings
-                ListBox1.Items.Add(strSomething)
+            Dim str As String
+            For Each str In My.Settings.strings
+                ListBox1.Items.Add(str)
                 count += 1
             Next
 
-            Dim strSomething2 As String
-            For Each strSomething2 In My.Settings.strings2
-                ListBox2.Items.Add(strSomething2)
+            Dim str2 As String
+            For Each str2 In My.Settings.strings2
+                ListBox2.Items.Add(str2)
                 count += 1
             Next
 
-            Dim strSomething3 As String
-            For Each strSomething3 In My.Settings.strings3
-                ListBox3.Items.Add(strSomething3)
+            Dim str3 As String
+            For Each str3 In My.Settings.strings3
+                ListBox3.Items.Add(str3)
                 count += 1
             Next
 
-            Dim strSomething4 As String
-            For Each strSomething4 In My.Settings.bar
-                ListBox4.Items.Add(strSomething4)
+            Dim str4 As String
+            For Each str4 In My.Settings.bar
+                ListBox4.Items.Add(str4)
                 count += 1
             Next
             Me.Text = "Locky (" & My.Settings.username & ")"

@@ -1,7 +1,7 @@
 Public Class chancetext
     Function Pwd(ByVal iLength As Integer) As String
         Dim strPassword As String = String.Empty
-        Dim iCount As Integer
+        Dim iCharCode As Integer
         Dim bValidChar As Boolean
         Dim rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
         Dim buffer(3) As Byte
@@ -9,8 +9,8 @@ Public Class chancetext
         For i As Integer = 1 To iLength
             Do
                 rng.GetBytes(buffer)
-                iCount = Int(75 * (BitConverter.ToUInt32(buffer, 0) / 4294967296.0) + 48)
-                Select Case iCount
+                iCharCode = Int(75 * (BitConverter.ToUInt32(buffer, 0) / 4294967296.0) + 48)
+                Select Case iCharCode
                     Case 48 To 57, 65 To 90, 97 To 122
                         bValidChar = True
                     Case Else
@@ -18,7 +18,7 @@ Public Class chancetext
                 End Select
             Loop While bValidChar = False
             bValidChar = False
-            strPassword = strPassword & Chr(iCount)
+            strPassword = strPassword & Chr(iCharCode)
         Next
         rng.Dispose()
         Pwd = strPassword
@@ -27,9 +27,9 @@ Public Class chancetext
     Private Sub chancetext_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         If My.Settings.one = True Then
-            Dim X As Integer
-            X = MsgBox("Do You Want To Save Changes?" & vbNewLine & " " & vbNewLine & "And Do You Want Next time to Login With Your Text Password!", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "Did You Save?")
-            If X = MsgBoxResult.Yes Then
+            Dim answer As Integer
+            answer = MsgBox("Do You Want To Save Changes?" & vbNewLine & " " & vbNewLine & "And Do You Want Next time to Login With Your Text Password!", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "Did You Save?")
+            If answer = MsgBoxResult.Yes Then
                 If TextBox1.Text = TextBox5.Text Then
                     If TextBox1.TextLength > 15 Then
                         If My.Settings.balloon = True Then
@@ -142,7 +142,7 @@ Public Class chancetext
                     End If
                 End If
 
-            ElseIf X = MsgBoxResult.Cancel Then
+            ElseIf answer = MsgBoxResult.Cancel Then
                 e.Cancel = True
                 If My.Settings.top = True Then
                     Me.TopMost = False
@@ -205,7 +205,7 @@ Public Class chancetext
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             If TextBox3.Text > 15 Then
                 TextBox3.Text = "15"
