@@ -28,7 +28,7 @@ Public Class chancetext
 
         If My.Settings.one = True Then
             Dim answer As Integer
-            answer = MsgBox("Do You Want To Save Changes?" & vbNewLine & " " & vbNewLine & "And Do You Want Next time to Login With Your Text Password!", MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "Did You Save?")
+            answer = MsgBox("Do You Want To Save Changes?" & vbNewLine & " " & vbNewLine & "And Do You Want Next time to Login With Your Text Password!", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Did You Save?")
             If answer = MsgBoxResult.Yes Then
                 If TextBox1.Text = TextBox5.Text Then
                     If TextBox1.TextLength > 15 Then
