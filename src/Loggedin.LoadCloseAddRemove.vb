@@ -238,16 +238,11 @@ Partial Public Class Loggedin
         End If
 
         If My.Settings.autoback = True Then
-            Dim nu As Date
-            nu = DateValue(Now)
-            Dim myVar As Int32 = Month(nu)
-            Label10.Text = myVar
+            Label10.Text = Month(Now)
             If My.Settings.month = Label10.Text Then
             Else
                 Try
-                    Dim datumstring1 As Date
-                    datumstring1 = DateValue(Now)
-                    Label7.Text = datumstring1
+                    Label7.Text = DateValue(Now)
                     Label7.Text = Label7.Text.Replace("/", "-")
                     Dim file As System.IO.StreamWriter = New System.IO.StreamWriter(My.Settings.plek.ToString & "\Locky Automatic BackUp " & Label7.Text & ".Locky")
                     For i As Integer = 0 To ListBox2.Items.Count() - 1

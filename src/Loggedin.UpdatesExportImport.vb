@@ -23,7 +23,6 @@ Partial Public Class Loggedin
         setInfo.TextBox5.Text = My.Settings.stpass
         My.Settings.Save()
         Dim tbpass As String
-        tbpass = TextBox3.Text
         If CheckBox2.Checked = True Then
             tbpass = "ѺѺѺѺѺѺѺ"
         Else
@@ -55,8 +54,8 @@ Partial Public Class Loggedin
             If My.Settings.win7 = True Then
                 TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
             End If
-            Dim request As HttpWebRequest = DirectCast(WebRequest.Create("http://downloads.lockyapp.example/Locky-version.txt"), HttpWebRequest)
-            Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+            Dim request As WebRequest = WebRequest.Create("http://downloads.lockyapp.example/Locky-version.txt")
+            Dim response As WebResponse = request.GetResponse()
             Dim reader As New StreamReader(response.GetResponseStream())
             Dim latestVersion As String = reader.ReadToEnd()
             response.Close()
@@ -128,8 +127,7 @@ Partial Public Class Loggedin
                         NotifyIcon1.BalloonTipText = "Exporting all your passwords."
                         NotifyIcon1.ShowBalloonTip(0)
                     End If
-                    Dim datetoday As Date = DateValue(Now)
-                    Label7.Text = datetoday
+                    Label7.Text = DateValue(Now)
                     Label7.Text = Label7.Text.Replace("/", "-")
                     Me.Text = "Locky (" & My.Settings.username & ")" & " - Exporting..."
                     sFile.FileName = "Locky BackUp " & Label7.Text
@@ -193,8 +191,7 @@ Partial Public Class Loggedin
                 If My.Settings.win7 = True Then
                     TaskbarManager.Instance.SetProgressState(Microsoft.WindowsAPICodePack.Taskbar.TaskbarProgressBarState.Indeterminate)
                 End If
-                Dim datetoday As Date = DateValue(Now)
-                Label7.Text = datetoday
+                Label7.Text = DateValue(Now)
                 Label7.Text = Label7.Text.Replace("/", "-")
                 Me.Text = "Locky (" & My.Settings.username & ")" & " - Exporting..."
                 sFile.FileName = "Locky BackUp " & Label7.Text
@@ -281,7 +278,7 @@ Partial Public Class Loggedin
             str = r.ReadToEnd
             r.Close()
             Dim lns() As String
-            lns = str.Replace(Chr(13), "").Split(Chr(10))
+            lns = str.Replace(vbCr, "").Split(vbLf)
             ListBox5.Items.AddRange(lns)
             Do While ListBox5.Items.Count >= 4
                 ListBox5.SelectedIndex = 0
@@ -380,27 +377,24 @@ Partial Public Class Loggedin
     End Sub
     Private Sub ToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
         If CheckBox7.Checked = True Then
-            Dim vSearch2 As Integer = ListBox2.Items.Count - 1
-            For vCount2 As Integer = 0 To vSearch2
-                Dim word2 As String = CType(ListBox2.Items(vCount2), String)
+            For vCount2 As Integer = 0 To ListBox2.Items.Count - 1
+                Dim word2 As String = ListBox2.Items(vCount2)
                 If InStr(word2.ToLower, ToolStripTextBox1.Text.ToLower) Then
                     ListBox2.SelectedItem = word2
                 End If
             Next vCount2
         End If
         If CheckBox9.Checked = True Then
-            Dim vSearch1 As Integer = ListBox1.Items.Count - 1
-            For vCount1 As Integer = 0 To vSearch1
-                Dim word As String = CType(ListBox1.Items(vCount1), String)
+            For vCount1 As Integer = 0 To ListBox1.Items.Count - 1
+                Dim word As String = ListBox1.Items(vCount1)
                 If InStr(word.ToLower, ToolStripTextBox1.Text.ToLower) Then
                     ListBox1.SelectedItem = word
                 End If
             Next vCount1
         End If
         If CheckBox10.Checked = True Then
-            Dim vSearch3 As Integer = ListBox3.Items.Count - 1
-            For vCount3 As Integer = 0 To vSearch3
-                Dim word3 As String = CType(ListBox3.Items(vCount3), String)
+            For vCount3 As Integer = 0 To ListBox3.Items.Count - 1
+                Dim word3 As String = ListBox3.Items(vCount3)
                 If InStr(word3.ToLower, ToolStripTextBox1.Text.ToLower) Then
                     ListBox3.SelectedItem = word3
                 End If

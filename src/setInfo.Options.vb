@@ -227,7 +227,7 @@ Partial Public Class setInfo
             mailMessage.Body = ControlChars.CrLf & "Your Locky Password = ( " & My.Settings.pwd & " )" & ControlChars.CrLf & "Your Show/Hide Password = (" & My.Settings.showtxt & ")"
             Dim smtpClient As New SmtpClient("smtp.gmail.com")
 
-            smtpClient.Port = "587"
+            smtpClient.Port = 587
             smtpClient.Credentials = New System.Net.NetworkCredential("passwords@mailer.example", "YOUR_SMTP_PASSWORD")
 
             smtpClient.EnableSsl = True
@@ -372,9 +372,7 @@ Partial Public Class setInfo
             Else
                 My.Settings.autoback = True
                 My.Settings.Save()
-                Dim d As Date = DateValue(Now)
-                Dim MonthNumber As Integer = Month(d)
-                Label15.Text = MonthNumber
+                Label15.Text = Month(Now)
                 My.Settings.month = Label15.Text
                 CheckBox19.Checked = True
             End If
