@@ -80,8 +80,8 @@ Partial Public Class Loggedin
                                     End If
                                     ' If a list throws, the Catch ends the move part-way and later
                                     ' lists keep their old order.
-                                    CheckBox1.Checked = False
                                 Catch ex As Exception
+                                Finally
                                     CheckBox1.Checked = False
                                 End Try
 
@@ -177,8 +177,8 @@ Partial Public Class Loggedin
                                             ListBox5.SelectedIndex = index5
                                         End If
                                     End If
-                                    CheckBox1.Checked = False
                                 Catch ex As Exception
+                                Finally
                                     CheckBox1.Checked = False
                                 End Try
 
